@@ -1,0 +1,30 @@
+''' <summary>One test for each job of ../shared/JOBS.md, through the main form as the program opens it.</summary>
+<Collection("Program folder")>
+Public Class JobTests
+
+    Public Sub New()
+        FormDriver.SetProgramValue("bSearchDataIsOK", False)
+    End Sub
+
+    <Fact>
+    Public Sub Start_ShowsTitleSampleDealAndMakesEmptySaveFile()
+        If File.Exists(FormDriver.SaveFile) Then File.Delete(FormDriver.SaveFile)
+        Using driver As New FormDriver()
+            Dim sDate = File.GetLastWriteTime(Path.Combine(FormDriver.ProgramFolder, "FinderForBridgePBNdeals.exe")).ToString("yyyy-MM-dd")
+            Assert.StartsWith("Find Bridge Hands  In selected PBN-files. ", driver.Form.Text)
+            Assert.EndsWith("Fileversion:    " & sDate, driver.Form.Text)
+            Assert.Equal({"2354678", "32", "Q", "QJT", "9t", "AKq", "KAj", "KA987", "qj", "jt967", "9t876", "6", "KA", "845", "4532", "5432"}, driver.Suits(0))
+            Assert.False(driver.Box(20).Visible)
+            Assert.Equal("", File.ReadAllText(FormDriver.SaveFile))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EarlierLayout_CanBeCreatedAndShown()
+        Using form As New PBNfinder2021()
+            form.Show()
+            Application.DoEvents()
+            Assert.True(form.Visible)
+        End Using
+    End Sub
+End Class
