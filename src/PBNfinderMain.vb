@@ -186,7 +186,7 @@ merr:
                 ' Looking for Start search string: [Deal
                 k = 1
                 While (sPBNWhole.IndexOf("[Deal ", ii) > 0)
-                    iFileCount += 2 'increase number of searched Deals
+                    iFileCount += 1 'increase number of searched Deals
                     itemp = sPBNWhole.IndexOf("[Deal ", ii)             ' Position of [Deal
                     ' Skips the 9 characters of [Deal "N: (tag name, space, quote, first seat
                     ' letter and colon) and takes 67: 52 cards, 3 dots per hand times 4 hands =

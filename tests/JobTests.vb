@@ -20,6 +20,21 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub SearchForBridgeDeal_ListsTheMatchingDealAndCountsEachDealOnce()
+        Using driver As New FormDriver(), folder As New PbnFolder()
+            Dim sOther = "AKQJT98.32.Q.765 T9.AKQ.AKJ.AK98 QJ.JT976.T9876.4 76.854.5432.QJT3"
+            Dim sFile = folder.Add("deals.PBN", sOther, PbnFolder.SampleDeal, sOther)
+            driver.Click("cmdCheckInputData")
+            folder.List(driver)
+            driver.Click("cmdSearchForDeal")
+            Dim rows = driver.Rows("ListBoxFoundSearchedDeal")
+            Assert.Equal({"02     " & vbTab & PbnFolder.SampleDeal & vbTab & sFile,
+                          "3 deals was checked and 1 found.",
+                          "Cards in hand and suit are searched, but can be in any place (NS, NH, ND, NC, ES, EH etc.))"}, rows.Skip(3))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub EarlierLayout_CanBeCreatedAndShown()
         Using form As New PBNfinder2021()
             form.Show()
