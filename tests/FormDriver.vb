@@ -19,15 +19,12 @@ Friend NotInheritable Class FormDriver
         Function(f) f, Function(f) If(File.Exists(f), File.ReadAllText(f), Nothing))
     Public ReadOnly Form As PBNfinderMain
 
+    ''' <summary>Starts the form as a fresh start of the program does, with Save not yet allowed.</summary>
     Public Sub New()
+        GetType(PBNfinderMain).Assembly.GetType("FinderForBridgePBNdeals.PSNsearchGetCompiling").GetField("bSearchDataIsOK").SetValue(Nothing, False)
         Form = New PBNfinderMain()
         Form.Show()
         Application.DoEvents()
-    End Sub
-
-    ''' <summary>Sets a value of the program's module, as a fresh start of the program has it.</summary>
-    Public Shared Sub SetProgramValue(sName As String, oValue As Object)
-        GetType(PBNfinderMain).Assembly.GetType("FinderForBridgePBNdeals.PSNsearchGetCompiling").GetField(sName).SetValue(Nothing, oValue)
     End Sub
 
     Public Function Find(Of T As Control)(sName As String) As T

@@ -2,10 +2,6 @@
 <Collection("Program folder")>
 Public Class JobTests
 
-    Public Sub New()
-        FormDriver.SetProgramValue("bSearchDataIsOK", False)
-    End Sub
-
     <Fact>
     Public Sub Start_ShowsTitleSampleDealAndMakesEmptySaveFile()
         If File.Exists(FormDriver.SaveFile) Then File.Delete(FormDriver.SaveFile)

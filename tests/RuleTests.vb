@@ -2,10 +2,6 @@
 <Collection("Program folder")>
 Public Class RuleTests
 
-    Public Sub New()
-        FormDriver.SetProgramValue("bSearchDataIsOK", False)
-    End Sub
-
     <Theory>
     <InlineData(0, "8765431", "There was spurious card '1' in North's hand in Spades")>
     <InlineData(5, "AKQ2", "Wrong amount of cards in East's hand." & vbCrLf & "Wrong amount of cards in Hearts.")>
