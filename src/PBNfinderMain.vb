@@ -1214,8 +1214,8 @@ merr:
 
 
         ' A saved deal is 16 suit strings joined by 15 tabs: 52 cards + 15 tabs = 67 characters
-        ' after Trim.
-        If (s.Trim.Length <> 67) Then
+        ' as read; a void first or last suit leaves a tab at an end.
+        If (s.Length <> 67) Then
             MsgBox("Data length is incorrect." & vbCrLf & "Cannot use data from" & vbCrLf & sfSave.ToString, MsgBoxStyle.Exclamation, "Check file, 52 characters, spaced with 15 tabs")
             Exit Sub
         End If

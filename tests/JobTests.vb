@@ -94,7 +94,7 @@ Public Class JobTests
     <Fact>
     Public Sub ReadSearchDeal_BringsBackTheSavedDealInANewStart()
         Using saving As New FormDriver()
-            saving.Enter("AKQJT98", "", "QJT", "KQJ", "765432", "AK", "", "A9876", "", "QJT98765432", "32", "", "", "", "AK987654", "T5432")
+            saving.Enter("", "AKQJT98", "QJT", "KQJ", "AKQJT98765432", "", "", "", "", "", "432", "AT98765432", "", "765432", "AK98765", "")
             saving.Click("cmdCheckInputData")
             saving.Click("cmdSearchDealSave")
             Using reading As New FormDriver()
