@@ -146,11 +146,18 @@ merr:
         Dim iPBNVal(256) As Integer
         Dim ii As Integer, sFile As String, sPBNWhole As String
         Dim sThisDealPBN As String
+        Dim sHands() As String
         Dim itemp As Integer
         Dim iCanidatCount As Integer
         iCanidatCount = 0
         Dim iFileCount As Integer
         iFileCount = 0
+        ' As Save, searches only after a passed check; before any check the search strings are
+        ' Nothing and each deal would give an error box.
+        If Not (bSearchDataIsOK) Then
+            MsgBox("Input data is incorrect or not checked", MsgBoxStyle.Exclamation, "First check input search data!")
+            Exit Sub
+        End If
         On Error GoTo merr
         ProgressBar.Minimum = 0
         ' Maximum also counts the three header rows, so Value = i never exceeds it.
@@ -185,7 +192,7 @@ merr:
                 ' Start looking for deals
                 ' Looking for Start search string: [Deal
                 k = 1
-                While (sPBNWhole.IndexOf("[Deal ", ii) > 0)
+                While (sPBNWhole.IndexOf("[Deal ", ii) >= 0)
                     iFileCount += 1 'increase number of searched Deals
                     itemp = sPBNWhole.IndexOf("[Deal ", ii)             ' Position of [Deal
                     ' Skips the 9 characters of [Deal "N: (tag name, space, quote, first seat
@@ -193,6 +200,13 @@ merr:
                     ' 12, and 3 spaces between hands. If the file ends before that, Substring
                     ' throws and the handler at merr ends the whole search.
                     sPBN = sPBNWhole.Substring(itemp + 9, 67)
+                    ' The tag may begin with any seat, named by the letter before the colon; the
+                    ' hands are turned so that North's comes first, as the result boxes expect.
+                    j = "NESW".IndexOf(sPBNWhole.Substring(itemp + 7, 1))
+                    If (j > 0) Then
+                        sHands = sPBN.Split(" ")
+                        sPBN = sHands(4 - j) & " " & sHands((5 - j) Mod 4) & " " & sHands((6 - j) Mod 4) & " " & sHands((7 - j) Mod 4)
+                    End If
                     ' sPBN keeps the real cards for the result row; only the converted copy is
                     ' compared with the pattern.
                     sThisDealPBN = fChangePBNtoWild(sPBN)

@@ -53,9 +53,11 @@ Public Class JobTests
     Public Sub SearchForBridgeDeal_ListsTheMatchingDealAndCountsEachDealOnce()
         Using driver As New FormDriver(), folder As New PbnFolder()
             Dim sOther = "AKQJT98.32.Q.765 T9.AKQ.AKJ.AK98 QJ.JT976.T9876.4 76.854.5432.QJT3"
-            Dim sFile = folder.Add("deals.PBN", sOther, PbnFolder.SampleDeal, sOther)
-            driver.Click("cmdCheckInputData")
+            Dim sFile = Path.Combine(folder.Root, "deals.PBN")
+            File.WriteAllText(sFile, String.Concat({sOther, PbnFolder.SampleDeal, sOther}.Select(Function(d) "[Deal ""N:" & d & """]" & vbLf)))
             folder.List(driver)
+            Assert.Equal({"Input data is incorrect or not checked"}, driver.Click("cmdSearchForDeal"))
+            driver.Click("cmdCheckInputData")
             driver.Click("cmdSearchForDeal")
             Dim rows = driver.Rows("ListBoxFoundSearchedDeal")
             Assert.Equal({"02     " & vbTab & PbnFolder.SampleDeal & vbTab & sFile,
@@ -67,7 +69,7 @@ Public Class JobTests
     <Fact>
     Public Sub ShowFoundDeal_FillsTheResultBoxesFromTheClickedRow()
         Using driver As New FormDriver(), folder As New PbnFolder()
-            folder.Add("deal.PBN", PbnFolder.SampleDeal)
+            File.WriteAllText(Path.Combine(folder.Root, "deal.PBN"), "[Board ""2""]" & vbLf & "[Deal ""E:T9.AKQ.AKJ.AK987 QJ.JT976.T9876.6 AK.854.5432.5432 8765432.32.Q.QJT""]")
             driver.Click("cmdCheckInputData")
             folder.List(driver)
             driver.Click("cmdSearchForDeal")
