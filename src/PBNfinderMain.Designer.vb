@@ -1039,7 +1039,7 @@ Partial Class PBNfinderMain
         Me.Name = "PBNfinderMain"
         Me.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Find Bridge Hands  in selected PBN-files. Copyright Jon Q Example, Exampletown, Exampleland, 2021"
         CType(Me.Image04, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Image03, System.ComponentModel.ISupportInitialize).EndInit()

@@ -11,6 +11,7 @@ Public Class JobTests
             Assert.EndsWith("Fileversion:    " & sDate, driver.Form.Text)
             Assert.Equal({"2354678", "32", "Q", "QJT", "9t", "AKq", "KAj", "KA987", "qj", "jt967", "9t876", "6", "KA", "845", "4532", "5432"}, driver.Suits(0))
             Assert.False(driver.Box(20).Visible)
+            Assert.True(Screen.PrimaryScreen.WorkingArea.Contains(driver.Form.Bounds))
             Assert.Equal("", File.ReadAllText(FormDriver.SaveFile))
         End Using
     End Sub
