@@ -21,7 +21,7 @@ Friend NotInheritable Class FormDriver
 
     ''' <summary>Starts the form as a fresh start of the program does, with Save not yet allowed.</summary>
     Public Sub New()
-        GetType(PBNfinderMain).Assembly.GetType("FinderForBridgePBNdeals.PSNsearchGetCompiling").GetField("bSearchDataIsOK").SetValue(Nothing, False)
+        GetType(PBNfinderMain).Assembly.GetType("FinderForBridgePBNdeals.PBNsearchGlobals").GetField("bSearchDataIsOK").SetValue(Nothing, False)
         Form = New PBNfinderMain()
         Form.Show()
         Application.DoEvents()

@@ -1,4 +1,4 @@
-Module PSNsearchGetCompiling
+Module PBNsearchGlobals
     Public myRoutine As String = ""
     Public theAns As Integer = 0
     Public myBTN As Integer = 0
