@@ -25,8 +25,8 @@ Public Class PBNfinderMain
 
         ' Creates an empty save file so the Read button finds one; an empty file then fails its
         ' 67-character length test.
-        If Not (System.IO.File.Exists(msAddinDir & "\" & "mySearhedPBN.txt")) Then
-            System.IO.File.WriteAllText(msAddinDir & "\" & "mySearhedPBN.txt", "")
+        If Not (System.IO.File.Exists(msAddinDir & sSavedSearchString)) Then
+            System.IO.File.WriteAllText(msAddinDir & sSavedSearchString, "")
 
         Else
         End If
@@ -71,7 +71,7 @@ Public Class PBNfinderMain
         sStartFolderFolder = My.Application.Info.DirectoryPath()
         ' myStartFolder.txt in the program folder remembers the last chosen folder and preselects
         ' it in the dialog.
-        sfStartFolder = sStartFolderFolder & "\" & "myStartFolder.txt"
+        sfStartFolder = sStartFolderFolder & sSavedStartFolder
         If Not (File.Exists(sfStartFolder)) Then
         Else
             sRead = System.IO.File.ReadAllText(sfStartFolder)
@@ -107,9 +107,9 @@ Public Class PBNfinderMain
         k = 0
 
         If (bSearchAll) Then
-            sAllPBNfiles = System.IO.Directory.GetFiles(sSearchPath, "*.PBN", IO.SearchOption.AllDirectories)
+            sAllPBNfiles = System.IO.Directory.GetFiles(sSearchPath, sExtension, IO.SearchOption.AllDirectories)
         Else
-            sAllPBNfiles = System.IO.Directory.GetFiles(sSearchPath, "*.PBN", IO.SearchOption.TopDirectoryOnly)
+            sAllPBNfiles = System.IO.Directory.GetFiles(sSearchPath, sExtension, IO.SearchOption.TopDirectoryOnly)
         End If
         ' GetUpperBound is the count minus one, so -1 means no files and 5 files give 4; the
         ' header shows iNumFiles + 1.
@@ -192,9 +192,9 @@ merr:
                 ' Start looking for deals
                 ' Looking for Start search string: [Deal
                 k = 1
-                While (sPBNWhole.IndexOf("[Deal ", ii) >= 0)
+                While (sPBNWhole.IndexOf(sDealTag, ii) >= 0)
                     iFileCount += 1 'increase number of searched Deals
-                    itemp = sPBNWhole.IndexOf("[Deal ", ii)             ' Position of [Deal
+                    itemp = sPBNWhole.IndexOf(sDealTag, ii)             ' Position of [Deal
                     ' Skips the 9 characters of [Deal "N: (tag name, space, quote, first seat
                     ' letter and colon) and takes 67: 52 cards, 3 dots per hand times 4 hands =
                     ' 12, and 3 spaces between hands. If the file ends before that, Substring
@@ -777,9 +777,6 @@ merr:
         Dim tLReturn As Boolean
         Dim dd As String
         Dim i, j, ierrcount As Integer
-        Dim FullCardsstring As Object
-
-        FullCardsstring = "AKQJT98765432"
 
         Dim sStringMiss() As String, sStringPos() As String
         Dim sMessage As String
@@ -801,7 +798,7 @@ merr:
             For j = 0 To txtCardsInputString(i).Length - 1
                 dd = txtCardsInputString(i).Substring(j, 1)
 
-                If (FullCardsstring.indexof(dd) < 0) Then
+                If (sAllowedCards.IndexOf(dd) < 0) Then
                     sStringMiss(ierrcount) = dd
                     sStringPos(ierrcount) = CStr(i)
                     ierrcount += 1
@@ -1221,7 +1218,7 @@ merr:
 
         i = 0
         sfFolder = My.Application.Info.DirectoryPath()
-        sfName = "\" & "mySearhedPBN.txt"
+        sfName = sSavedSearchString
         sfSave = sfFolder & sfName
 
         s = System.IO.File.ReadAllText(sfSave)
@@ -1257,7 +1254,7 @@ merr:
         Dim i As Integer
 
         sfFolder = My.Application.Info.DirectoryPath()
-        sfName = "\" & "mySearhedPBN.txt"
+        sfName = sSavedSearchString
         sfSave = sfFolder & sfName
 
         ' Saves only after a passed check, so the file holds a full deal without repeated cards,
@@ -1282,11 +1279,10 @@ merr:
     End Sub
 
     Private Sub CB_suitLlengths_Click(sender As Object, e As EventArgs) Handles CB_SuitLlengths.Click
-        ' Click runs after the box has already toggled itself; the answer sets the final state. 6
-        ' is the Yes result. Yes also clears honors and pips, so suit-length mode never mixes with
-        ' the other two.
+        ' Click runs after the box has already toggled itself; the answer sets the final state. Yes
+        ' also clears honors and pips, so suit-length mode never mixes with the other two.
         theAns = MsgBox("Normally you should not use this altrnative, " & vbCrLf & "are you sure that only suit lengths are checked", MsgBoxStyle.YesNo Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2, "Answer")
-        If (theAns = 6) Then
+        If (theAns = MsgBoxResult.Yes) Then
             CB_SuitLlengths.Checked = True
             CB_honors.Checked = False
             CB_pips.Checked = False
