@@ -143,7 +143,6 @@ merr:
         Dim i As Integer, j As Integer
         Dim k As Integer
         Dim sPBN As String, sStartTag As String, sSortedTag As String
-        Dim iPBNVal(256) As Integer
         Dim ii As Integer, sFile As String, sPBNWhole As String
         Dim sThisDealPBN As String
         Dim sHands() As String
@@ -622,11 +621,7 @@ merr:
     ''' that contains it, e.g. "AK" is found in "AKQ" and "zzz" in "zzzzz". An empty pattern (a
     ''' void) always passes, since String.IndexOf returns 0 for an empty string.
     ''' </summary>
-    Private Function fCheckIfDealWasFoundInPBN(sPBNin As String) As Boolean
-        Dim sPBN As String
-        sPBN = ""
-        sPBN = sPBNin
-
+    Private Function fCheckIfDealWasFoundInPBN(sPBN As String) As Boolean
         On Error GoTo merr
         Dim tLReturn As Boolean
 
@@ -1158,10 +1153,7 @@ merr:
     ''' identical. The function name is set to the input first, so on an error the deal text comes
     ''' back unchanged.
     ''' </summary>
-    Private Function fChangePBNtoWild(sPBNin As String) As String
-        Dim sPBN As String
-        sPBN = ""
-        sPBN = sPBNin
+    Private Function fChangePBNtoWild(sPBN As String) As String
         fChangePBNtoWild = sPBN
         On Error GoTo merr
         If (CB_honors.Checked) Then
@@ -1209,7 +1201,6 @@ merr:
     Private Sub cmdSearchDealRead_Click(sender As Object, e As EventArgs) Handles cmdSearchDealRead.Click
 
         Dim sfSave As String
-        Dim sfName As String
         Dim sfFolder As String
 
         Dim i As Integer
@@ -1218,8 +1209,7 @@ merr:
 
         i = 0
         sfFolder = My.Application.Info.DirectoryPath()
-        sfName = sSavedSearchString
-        sfSave = sfFolder & sfName
+        sfSave = sfFolder & sSavedSearchString
 
         s = System.IO.File.ReadAllText(sfSave)
 
@@ -1227,7 +1217,7 @@ merr:
         ' A saved deal is 16 suit strings joined by 15 tabs: 52 cards + 15 tabs = 67 characters
         ' as read; a void first or last suit leaves a tab at an end.
         If (s.Length <> 67) Then
-            MsgBox("Data length is incorrect." & vbCrLf & "Cannot use data from" & vbCrLf & sfSave.ToString, MsgBoxStyle.Exclamation, "Check file, 52 characters, spaced with 15 tabs")
+            MsgBox("Data length is incorrect." & vbCrLf & "Cannot use data from" & vbCrLf & sfSave, MsgBoxStyle.Exclamation, "Check file, 52 characters, spaced with 15 tabs")
             Exit Sub
         End If
 
@@ -1248,14 +1238,12 @@ merr:
 
     Private Sub cmdSearchDealSave_Click(sender As Object, e As EventArgs) Handles cmdSearchDealSave.Click
         Dim sfSave As String
-        Dim sfName As String
         Dim sfFolder As String
         Dim s As String
         Dim i As Integer
 
         sfFolder = My.Application.Info.DirectoryPath()
-        sfName = sSavedSearchString
-        sfSave = sfFolder & sfName
+        sfSave = sfFolder & sSavedSearchString
 
         ' Saves only after a passed check, so the file holds a full deal without repeated cards,
         ' in slot order.
