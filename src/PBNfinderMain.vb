@@ -16,23 +16,23 @@ Public Class PBNfinderMain
         ' Set default values for info
         Dim myVersionInfo As String
         myVersionInfo = ""
-        Dim msaddinFullName As String
-        Dim msAddinDir As String
-        Dim msaddinName As String
-        msAddinDir = My.Application.Info.DirectoryPath
-        msaddinName = My.Application.Info.AssemblyName & ".exe"
-        msaddinFullName = msAddinDir & "\" & msaddinName
+        Dim sProgramFullName As String
+        Dim sProgramFolder As String
+        Dim sProgramName As String
+        sProgramFolder = My.Application.Info.DirectoryPath
+        sProgramName = My.Application.Info.AssemblyName & ".exe"
+        sProgramFullName = sProgramFolder & "\" & sProgramName
 
         ' Creates an empty save file so the Read button finds one; an empty file then fails its
         ' 67-character length test.
-        If Not (System.IO.File.Exists(msAddinDir & sSavedSearchString)) Then
-            System.IO.File.WriteAllText(msAddinDir & sSavedSearchString, "")
+        If Not (System.IO.File.Exists(sProgramFolder & sSavedSearchString)) Then
+            System.IO.File.WriteAllText(sProgramFolder & sSavedSearchString, "")
 
         Else
         End If
 
         Dim zCreationDate As Date
-        zCreationDate = FileDateTime(msaddinFullName)
+        zCreationDate = FileDateTime(sProgramFullName)
         Dim sn As String
         ' Pads to two digits by prefixing "00" and keeping the last two characters, e.g. month 3
         ' gives "003" and then "03".
@@ -65,13 +65,13 @@ Public Class PBNfinderMain
 
     Private Sub cmdStartFolder_Click(sender As Object, e As EventArgs) Handles cmdStartFolder.Click
         Dim sfStartFolder As String
-        Dim sStartFolderFolder As String
+        Dim sProgramFolder As String
         Dim sRead As String
 
-        sStartFolderFolder = My.Application.Info.DirectoryPath()
+        sProgramFolder = My.Application.Info.DirectoryPath()
         ' myStartFolder.txt in the program folder remembers the last chosen folder and preselects
         ' it in the dialog.
-        sfStartFolder = sStartFolderFolder & sSavedStartFolder
+        sfStartFolder = sProgramFolder & sSavedStartFolder
         If Not (File.Exists(sfStartFolder)) Then
         Else
             sRead = System.IO.File.ReadAllText(sfStartFolder)
@@ -142,15 +142,15 @@ merr:
     Private Sub cmdSearchForDeal_Click(sender As Object, e As EventArgs) Handles cmdSearchForDeal.Click
         Dim i As Integer, j As Integer
         Dim k As Integer
-        Dim sPBN As String, sStartTag As String, sSortedTag As String
+        Dim sPBN As String, sDealNo As String, sSearchSummary As String
         Dim ii As Integer, sFile As String, sPBNWhole As String
         Dim sThisDealPBN As String
         Dim sHands() As String
         Dim itemp As Integer
         Dim iCanidatCount As Integer
         iCanidatCount = 0
-        Dim iFileCount As Integer
-        iFileCount = 0
+        Dim iDealCount As Integer
+        iDealCount = 0
         ' As Save, searches only after a passed check; before any check the search strings are
         ' Nothing and each deal would give an error box.
         If Not (bSearchDataIsOK) Then
@@ -192,7 +192,7 @@ merr:
                 ' Looking for Start search string: [Deal
                 k = 1
                 While (sPBNWhole.IndexOf(sDealTag, ii) >= 0)
-                    iFileCount += 1 'increase number of searched Deals
+                    iDealCount += 1 'increase number of searched Deals
                     itemp = sPBNWhole.IndexOf(sDealTag, ii)             ' Position of [Deal
                     ' Skips the 9 characters of [Deal "N: (tag name, space, quote, first seat
                     ' letter and colon) and takes 67: 52 cards, 3 dots per hand times 4 hands =
@@ -216,15 +216,15 @@ merr:
                         ' k restarts at 1 for every file, so the number is the deal's position
                         ' within its own file; below 10 it is padded to two digits.
                         If (k < 10) Then
-                            sStartTag = "0" & k.ToString & "     "
+                            sDealNo = "0" & k.ToString & "     "
                         Else
-                            sStartTag = k.ToString & "     "
+                            sDealNo = k.ToString & "     "
 
                         End If
                         ' The click handler relies on this layout: number, tab, deal text, tab,
                         ' file path. The deal text is the unconverted one, so clicking a row shows
                         ' real cards even when wildcards were used.
-                        ListBoxFoundSearchedDeal.Items.Add(sStartTag & vbTab & sPBN & vbTab & sFile)
+                        ListBoxFoundSearchedDeal.Items.Add(sDealNo & vbTab & sPBN & vbTab & sFile)
                     End If
                     ' Moves the search start past this tag so the next IndexOf finds the following
                     ' deal.
@@ -233,25 +233,25 @@ merr:
                 End While
             End If
         Next
-        ListBoxFoundSearchedDeal.Items.Add(iFileCount.ToString & " deals was checked and " & iCanidatCount.ToString & " found.")
-        sSortedTag = ""
+        ListBoxFoundSearchedDeal.Items.Add(iDealCount.ToString & " deals was checked and " & iCanidatCount.ToString & " found.")
+        sSearchSummary = ""
         If (CB_honors.Checked) Then
-            sSortedTag += "Wildcards are used for Honors AKQJT" & vbTab
+            sSearchSummary += "Wildcards are used for Honors AKQJT" & vbTab
         End If
-        If (sSortedTag = "") Then
+        If (sSearchSummary = "") Then
         Else
-            sSortedTag += ", and "
+            sSearchSummary += ", and "
         End If
         If (CB_pips.Checked) Then
-            sSortedTag += "Wildcards are used for Pip cards 98765432 " & vbTab
+            sSearchSummary += "Wildcards are used for Pip cards 98765432 " & vbTab
         End If
         If (CB_SuitLlengths.Checked) Then
-            sSortedTag += "Only suit lengths were significant, voids may fiv totally incorrect results"
+            sSearchSummary += "Only suit lengths were significant, voids may fiv totally incorrect results"
         End If
-        If (sSortedTag = "") Then
-            sSortedTag = "Cards in hand and suit are searched, but can be in any place (NS, NH, ND, NC, ES, EH etc.))"
+        If (sSearchSummary = "") Then
+            sSearchSummary = "Cards in hand and suit are searched, but can be in any place (NS, NH, ND, NC, ES, EH etc.))"
         End If
-        ListBoxFoundSearchedDeal.Items.Add(sSortedTag)
+        ListBoxFoundSearchedDeal.Items.Add(sSearchSummary)
 
 
         ListBoxFoundSearchedDeal.Visible = True
@@ -271,7 +271,7 @@ merr:
         Dim sOut As String
         Dim j As Integer, i As Integer
         Dim sDeal() As String
-        Dim sSpades() As String
+        Dim sHands() As String
         Dim sSuitCards() As String
         Dim sPBNDeal As String
 
@@ -290,10 +290,10 @@ merr:
         ' PBN hands are separated by spaces and the suits within a hand by dots, in spades,
         ' hearts, diamonds, clubs order. The first hand goes to slots 0-3 (the North boxes), the
         ' next to 4-7 and so on, so slot = suit + 4 * hand.
-        sSpades = sPBNDeal.Split(" ")
+        sHands = sPBNDeal.Split(" ")
         For i = 0 To 3
             For j = 0 To 3
-                sSuitCards = sSpades(i).Split(".")
+                sSuitCards = sHands(i).Split(".")
                 txtCardsFound(j + 4 * i) = sSuitCards(j)
             Next
         Next
@@ -770,7 +770,7 @@ merr:
     ''' </summary>
     Private Function fCheckForAllowedCards() As Boolean
         Dim tLReturn As Boolean
-        Dim dd As String
+        Dim sCard As String
         Dim i, j, ierrcount As Integer
 
         Dim sStringMiss() As String, sStringPos() As String
@@ -791,10 +791,10 @@ merr:
         ' Check input data
         For i = 0 To 15   '4 person = North, East, South West; 4 - Suit = Spades, Hearts, Diamonds, Clubs
             For j = 0 To txtCardsInputString(i).Length - 1
-                dd = txtCardsInputString(i).Substring(j, 1)
+                sCard = txtCardsInputString(i).Substring(j, 1)
 
-                If (sAllowedCards.IndexOf(dd) < 0) Then
-                    sStringMiss(ierrcount) = dd
+                If (sAllowedCards.IndexOf(sCard) < 0) Then
+                    sStringMiss(ierrcount) = sCard
                     sStringPos(ierrcount) = CStr(i)
                     ierrcount += 1
                 End If
